@@ -1,0 +1,86 @@
+Imports System.Data
+Imports System.IO
+Imports OpenQA.Selenium
+Imports OpenQA.Selenium.Chrome
+Imports OpenQA.Selenium.Support.UI
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>The Screen Options page, opened as a popup window in headless Chromium by a user signed in
+''' through the host's basic auth; the data file is put back as committed before and after each test.</summary>
+Public Class ScreenOptionsPage
+    Implements IDisposable
+
+    Private Shared ReadOnly Site As String = "127.0.0.1:" & If(Environment.GetEnvironmentVariable("PORT"), "8080")
+    Private Shared ReadOnly DataFile As String = FindDataFile()
+    Private Shared ReadOnly CommittedData As Byte() = File.ReadAllBytes(DataFile)
+
+    Public ReadOnly Driver As ChromeDriver
+
+    Public Sub New(user As String)
+        File.WriteAllBytes(DataFile, CommittedData)
+        Dim options As New ChromeOptions With {.BinaryLocation = "/usr/bin/chromium"}
+        options.AddArguments("--headless", "--no-sandbox", "--disable-gpu", "--disable-quic", "--no-first-run",
+                             "--disable-background-networking", "--disable-component-update", "--disable-sync")
+        Driver = New ChromeDriver(ChromeDriverService.CreateDefaultService("/usr/bin", "chromedriver"), options)
+        Driver.Navigate().GoToUrl($"http://{user}:{user}-secret@{Site}/images/spacer.gif")
+    End Sub
+
+    ''' <summary>Opens the page in a window of its own, as the grid does, so that it may close itself.</summary>
+    Public Sub Open(Optional query As String = "?PasswordListID=1")
+        Driver.SwitchTo().Window(Driver.WindowHandles.First())
+        Driver.ExecuteScript("window.open(arguments[0]);", $"http://{Site}/preferences/screenoptionspasswords.aspx{query}")
+        Driver.SwitchTo().Window(Driver.WindowHandles.Last())
+        Find("SaveButton")
+    End Sub
+
+    Public Function Find(id As String) As IWebElement
+        Return WaitFor(Function(d) d.FindElement(By.Id(id)))
+    End Function
+
+    Public Sub ShowTab(text As String)
+        Driver.FindElement(By.LinkText(text)).Click()
+    End Sub
+
+    ''' <summary>The labels of the items of a list box, with whether each is ticked and enabled.</summary>
+    Public Function Items(listBox As String) As List(Of (Text As String, Checked As Boolean, Enabled As Boolean))
+        Return Find(listBox).FindElements(By.TagName("label")).
+            Select(Function(label) (label.Text.Trim(), label.FindElement(By.TagName("input")).Selected, label.FindElement(By.TagName("input")).Enabled)).ToList()
+    End Function
+
+    Public Sub Tick(listBox As String, text As String, ticked As Boolean)
+        Dim box As IWebElement = Find(listBox).FindElements(By.TagName("label")).First(Function(label) label.Text.Trim() = text).FindElement(By.TagName("input"))
+        If box.Selected <> ticked Then box.Click()
+    End Sub
+
+    Public Function WaitFor(Of T)(condition As Func(Of IWebDriver, T)) As T
+        Return New WebDriverWait(Driver, TimeSpan.FromSeconds(10)).Until(condition)
+    End Function
+
+    Public Sub WaitUntilClosed()
+        WaitFor(Function(d) d.WindowHandles.Count = 1)
+    End Sub
+
+    Public Shared Function ReadData() As DataSet
+        Dim data As New DataSet()
+        data.ReadXml(DataFile)
+        Return data
+    End Function
+
+    Public Shared Sub WriteData(data As DataSet)
+        data.WriteXml(DataFile, XmlWriteMode.WriteSchema)
+    End Sub
+
+    Private Shared Function FindDataFile() As String
+        Dim folder As New DirectoryInfo(AppContext.BaseDirectory)
+        Do Until File.Exists(Path.Combine(folder.FullName, "src", "App_Data", "ScreenOptions.xml"))
+            folder = folder.Parent
+        Loop
+        Return Path.Combine(folder.FullName, "src", "App_Data", "ScreenOptions.xml")
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Driver.Quit()
+        File.WriteAllBytes(DataFile, CommittedData)
+    End Sub
+End Class
