@@ -15,10 +15,12 @@ Public Class ScreenOptionsPage
     Private Shared ReadOnly DataFile As String = FindDataFile()
     Private Shared ReadOnly CommittedData As Byte() = File.ReadAllBytes(DataFile)
 
+    Public Shared ReadOnly OptionIds As String() = {"CB1_ShowFilters", "CB1_Header", "PasswordsRecords", "CB2_ShowGrid", "CB2_Header",
+                                                   "RecentActivityRecords", "PagerStyleRadioButton", "CB3_ShowCharts", "PieChartTheme"}
     Public ReadOnly Driver As ChromeDriver
 
-    Public Sub New(user As String)
-        File.WriteAllBytes(DataFile, CommittedData)
+    Public Sub New(user As String, Optional keepData As Boolean = False)
+        If Not keepData Then File.WriteAllBytes(DataFile, CommittedData)
         Dim options As New ChromeOptions With {.BinaryLocation = "/usr/bin/chromium"}
         options.AddArguments("--headless", "--no-sandbox", "--disable-gpu", "--disable-quic", "--no-first-run",
                              "--disable-background-networking", "--disable-component-update", "--disable-sync")
@@ -54,12 +56,54 @@ Public Class ScreenOptionsPage
     End Sub
 
     Public Function WaitFor(Of T)(condition As Func(Of IWebDriver, T)) As T
-        Return New WebDriverWait(Driver, TimeSpan.FromSeconds(10)).Until(condition)
+        Dim wait As New WebDriverWait(Driver, TimeSpan.FromSeconds(10))
+        wait.IgnoreExceptionTypes(GetType(NoAlertPresentException), GetType(StaleElementReferenceException))
+        Return wait.Until(condition)
     End Function
+
+    ''' <summary>Runs the script, which posts the page back, and waits for the page that comes back.</summary>
+    Public Sub PostBack(script As String)
+        Driver.ExecuteScript("window.beforePostBack = true; " & script)
+        WaitFor(Function(d) Driver.ExecuteScript("return window.beforePostBack === undefined && document.readyState === 'complete';"))
+    End Sub
 
     Public Sub WaitUntilClosed()
         WaitFor(Function(d) d.WindowHandles.Count = 1)
     End Sub
+
+    ''' <summary>The value each option control shows, as the data file writes it.</summary>
+    Public Function Options() As Dictionary(Of String, String)
+        Return OptionIds.ToDictionary(Function(id) id, Function(id) ShownValue(Find(id)))
+    End Function
+
+    Private Shared Function ShownValue(control As IWebElement) As String
+        Select Case control.GetDomProperty("type")
+            Case "checkbox"
+                Return control.Selected.ToString()
+            Case Nothing
+                Return If(control.FindElements(By.CssSelector("input:checked")).FirstOrDefault()?.GetDomProperty("value"), "")
+            Case Else
+                Return control.GetDomProperty("value")
+        End Select
+    End Function
+
+    ''' <summary>The option controls that the user cannot change.</summary>
+    Public Function DisabledOptions() As List(Of String)
+        Return OptionIds.Where(Function(id) Find(id).FindElements(By.XPath("descendant-or-self::input | descendant-or-self::select")).Any(Function(input) Not input.Enabled)).ToList()
+    End Function
+
+    Public Shared Function StoredOptions(user As String) As Dictionary(Of String, String)
+        Dim row As DataRow = ReadData().Tables("UserScreenOptions").Rows.Find(user)
+        Return OptionIds.ToDictionary(Function(id) id, Function(id) row(id).ToString())
+    End Function
+
+    Public Shared Function StoredColumns(user As String, listId As Integer) As String
+        Return ReadData().Tables("PasswordListColumns").Rows.Find({user, listId})?("VisibleColumns")
+    End Function
+
+    Public Shared Function DataIsAsCommitted() As Boolean
+        Return File.ReadAllBytes(DataFile).SequenceEqual(CommittedData)
+    End Function
 
     Public Shared Function ReadData() As DataSet
         Dim data As New DataSet()
