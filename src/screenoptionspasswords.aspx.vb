@@ -163,9 +163,10 @@ Partial Public Class preferences_screenoptionspasswords
     ''' <summary>Each option that the user's policy fixes shows the policy's value, disabled and flagged.</summary>
     Private Sub ApplyPolicy(policy As DataRow)
         If policy Is Nothing Then Return
+        Dim controls As Dictionary(Of String, WebControl) = OptionControls
         For Each flag As KeyValuePair(Of String, Image) In PolicyFlags
             If Not policy.IsNull(flag.Key) Then
-                Dim control As WebControl = OptionControls(flag.Key)
+                Dim control As WebControl = controls(flag.Key)
                 SetValue(control, policy(flag.Key))
                 control.Enabled = False
                 flag.Value.Visible = True
