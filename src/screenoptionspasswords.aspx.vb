@@ -210,9 +210,12 @@ Partial Public Class preferences_screenoptionspasswords
         ClientScript.RegisterStartupScript(Me.GetType(), "CloseWindow", "CloseWindow();", True)
     End Sub
 
+    ''' <summary>Reads the data file under the lock that Save writes it under, so that no read meets a file half written.</summary>
     Private Function ReadData() As DataSet
         Dim data As New DataSet()
-        data.ReadXml(Server.MapPath(DataFile))
+        SyncLock DataFileLock
+            data.ReadXml(Server.MapPath(DataFile))
+        End SyncLock
         Return data
     End Function
 

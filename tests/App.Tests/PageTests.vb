@@ -1,3 +1,5 @@
+Imports System.Net
+Imports System.Threading
 Imports OpenQA.Selenium
 Imports Xunit
 
@@ -78,6 +80,24 @@ Public Class PageTests
             page.Open("?PasswordListID=3")
             Assert.Equal(saved, page.Options())
             Assert.Equal({"Title", "User Name", "Password", "Expiry Date"}, Checked(page.Items("PasswordColumnsListBox")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveKeepsTheDataWhileOthersOpenThePage()
+        Using page As New ScreenOptionsPage("alice"), saving As New CancellationTokenSource()
+            Dim openings As Task(Of HttpStatusCode)() = Enumerable.Range(0, 4).Select(Function(i) Task.Run(Function() ScreenOptionsPage.OpenUntil("bob", saving.Token))).ToArray()
+            For records As Integer = 1 To 10
+                page.Open()
+                page.ShowTab("Passwords Grid")
+                page.Find("PasswordsRecords").Clear()
+                page.Find("PasswordsRecords").SendKeys(records.ToString())
+                page.Find("SaveButton").Click()
+                page.WaitUntilClosed()
+            Next
+            saving.Cancel()
+            Assert.All(Task.WhenAll(openings).Result, Sub(status) Assert.Equal(HttpStatusCode.OK, status))
+            Assert.Equal("10", ScreenOptionsPage.StoredOptions("alice")("PasswordsRecords"))
         End Using
     End Sub
 

@@ -1,5 +1,10 @@
 Imports System.Data
 Imports System.IO
+Imports System.Net
+Imports System.Net.Http
+Imports System.Net.Http.Headers
+Imports System.Text
+Imports System.Threading
 Imports OpenQA.Selenium
 Imports OpenQA.Selenium.Chrome
 Imports OpenQA.Selenium.Support.UI
@@ -70,6 +75,19 @@ Public Class ScreenOptionsPage
     Public Sub WaitUntilClosed()
         WaitFor(Function(d) d.WindowHandles.Count = 1)
     End Sub
+
+    ''' <summary>Opens the page as the user, without a browser, again and again until cancelled;
+    ''' the first status that is not OK, else OK.</summary>
+    Public Shared Function OpenUntil(user As String, cancelled As CancellationToken) As HttpStatusCode
+        Using client As New HttpClient()
+            client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Basic", Convert.ToBase64String(Encoding.ASCII.GetBytes($"{user}:{user}-secret")))
+            Do Until cancelled.IsCancellationRequested
+                Dim status As HttpStatusCode = client.GetAsync($"http://{Site}/preferences/screenoptionspasswords.aspx?PasswordListID=1").Result.StatusCode
+                If status <> HttpStatusCode.OK Then Return status
+            Loop
+        End Using
+        Return HttpStatusCode.OK
+    End Function
 
     ''' <summary>The value each option control shows, as the data file writes it.</summary>
     Public Function Options() As Dictionary(Of String, String)
