@@ -85,7 +85,7 @@ Public Class PageTests
 
     <Fact>
     Public Sub SaveKeepsTheDataWhileOthersOpenThePage()
-        Using page As New ScreenOptionsPage("alice"), saving As New CancellationTokenSource()
+        Using page As New ScreenOptionsPage("alice"), saving As New CancellationTokenSource(TimeSpan.FromMinutes(2))
             Dim openings As Task(Of HttpStatusCode)() = Enumerable.Range(0, 4).Select(Function(i) Task.Run(Function() ScreenOptionsPage.OpenUntil("bob", saving.Token))).ToArray()
             For records As Integer = 1 To 10
                 page.Open()
