@@ -17,6 +17,7 @@ Public Class ScreenOptionsPage
     Implements IDisposable
 
     Private Shared ReadOnly Site As String = "127.0.0.1:" & If(Environment.GetEnvironmentVariable("PORT"), "8080")
+    Private Shared ReadOnly PageUrl As String = $"http://{Site}/preferences/screenoptionspasswords.aspx"
     Private Shared ReadOnly DataFile As String = FindDataFile()
     Private Shared ReadOnly CommittedData As Byte() = File.ReadAllBytes(DataFile)
 
@@ -36,7 +37,7 @@ Public Class ScreenOptionsPage
     ''' <summary>Opens the page in a window of its own, as the grid does, so that it may close itself.</summary>
     Public Sub Open(Optional query As String = "?PasswordListID=1")
         Driver.SwitchTo().Window(Driver.WindowHandles.First())
-        Driver.ExecuteScript("window.open(arguments[0]);", $"http://{Site}/preferences/screenoptionspasswords.aspx{query}")
+        Driver.ExecuteScript("window.open(arguments[0]);", PageUrl & query)
         Driver.SwitchTo().Window(Driver.WindowHandles.Last())
         Find("SaveButton")
     End Sub
@@ -82,7 +83,7 @@ Public Class ScreenOptionsPage
         Using client As New HttpClient()
             client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue("Basic", Convert.ToBase64String(Encoding.ASCII.GetBytes($"{user}:{user}-secret")))
             Do Until cancelled.IsCancellationRequested
-                Dim status As HttpStatusCode = client.GetAsync($"http://{Site}/preferences/screenoptionspasswords.aspx?PasswordListID=1").Result.StatusCode
+                Dim status As HttpStatusCode = client.GetAsync(PageUrl & "?PasswordListID=1").Result.StatusCode
                 If status <> HttpStatusCode.OK Then Return status
             Loop
         End Using
