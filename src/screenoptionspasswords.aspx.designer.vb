@@ -379,8 +379,7 @@ Namespace ASP
             tabStrip.SelectedIndex = 0
             tabStrip.MultiPageID = "RadMultiPage1"
             tabStrip.Skin = "Metro"
-            Dim stripWidth As New Unit(808.0R, UnitType.Pixel)
-            tabStrip.Width = stripWidth
+            tabStrip.Width = New Unit(808.0R, UnitType.Pixel)
             Me.__BuildControl__control17(tabStrip.Tabs)
             Me.__PageInspector_SetTraceData(New Object() {tabStrip, Nothing, 7864, 603, False})
             Return tabStrip
